@@ -3,4 +3,8 @@
 ''' </summary>
 Friend Class dlgAFDGOPexport
 
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+    End Sub
+
 End Class
